@@ -103,6 +103,9 @@ Public Property valuemb() As String
         pthGb.CenterColor = Color.Blue
         pthGb.SurroundColors = New Color() {Color.Black}
         e.Graphics.FillEllipse(pthGb, 0I, 0I, ancho, ancho)
+        linear.Dispose()
+        pthGb.Dispose()
+        pat.Dispose()
         Dim pen As SolidBrush = New SolidBrush(Color.FromArgb(102, 0, 100, 100))
         If Disc_Type = type_of_disc.DVD Then
             ' Percentage of capacity to one decimal, e.g. 2250 MB on a DVD gives 50.0.
@@ -120,18 +123,25 @@ Public Property valuemb() As String
             Dim centro As Single = ancho_barra / 2
             e.Graphics.FillEllipse(pen, xc - centro, xc - centro, ancho_barra, ancho_barra)
         End If
+        pen.Dispose()
 
         Dim ancho_ajuste As Single = ancho2 / 2
-        e.Graphics.FillEllipse(New SolidBrush(Color.FromArgb(102, 240, 96, 38)), xc - ancho_ajuste, xc - ancho_ajuste, ancho2, ancho2)
+        Using hub_brush As New SolidBrush(Color.FromArgb(102, 240, 96, 38))
+            e.Graphics.FillEllipse(hub_brush, xc - ancho_ajuste, xc - ancho_ajuste, ancho2, ancho2)
+        End Using
 
         Dim ancho_ajuste2 As Single = (Width / 12)
         Dim centro2 As Single = ancho_ajuste2 / 2
         ' The centre hole is painted in the background colour, Width/12 wide plus 5 px on each
         ' side.
-        e.Graphics.FillEllipse(New SolidBrush(Me.BackColor), xc - centro2 - 5, xc - centro2 - 5, ancho_ajuste2 + 10, ancho_ajuste2 + 10)
+        Using hole_brush As New SolidBrush(Me.BackColor)
+            e.Graphics.FillEllipse(hole_brush, xc - centro2 - 5, xc - centro2 - 5, ancho_ajuste2 + 10, ancho_ajuste2 + 10)
+        End Using
         ' Fixed offsets place the label 40 px left of and 15 px above the bottom-right corner at
         ' any size.
-        e.Graphics.DrawString(CStr(porc) & "%", New Font("Courier", 10, FontStyle.Bold), Brushes.Black, ancho - 40, ancho - 15)
+        Using label_font As New Font("Courier", 10, FontStyle.Bold)
+            e.Graphics.DrawString(CStr(porc) & "%", label_font, Brushes.Black, ancho - 40, ancho - 15)
+        End Using
     End Sub
     Private Sub control_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         ' Matching Width to Height keeps the control square, which OnPaint relies on.
