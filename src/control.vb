@@ -90,20 +90,13 @@ Public Property valuemb() As String
         Dim xc As Single = Width / 2
         Dim ancho As Single = Width
         Dim ancho2 As Single = Width / 4
-        Dim points(3) As Point
         Dim porc As Double
-        points(0) = New Point(0, 0)
-        points(1) = New Point(ancho, 0)
-        points(2) = New Point(ancho, ancho)
-        points(3) = New Point(0, ancho)
-        Dim linear As Drawing2D.PathGradientBrush = New PathGradientBrush(points)
         Dim pat As Drawing2D.GraphicsPath = New Drawing2D.GraphicsPath()
         pat.AddEllipse(0I, 0I, ancho, ancho)
         Dim pthGb As PathGradientBrush = New PathGradientBrush(pat)
         pthGb.CenterColor = Color.Blue
         pthGb.SurroundColors = New Color() {Color.Black}
         e.Graphics.FillEllipse(pthGb, 0I, 0I, ancho, ancho)
-        linear.Dispose()
         pthGb.Dispose()
         pat.Dispose()
         Dim pen As SolidBrush = New SolidBrush(Color.FromArgb(102, 0, 100, 100))
