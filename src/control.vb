@@ -99,7 +99,7 @@ Public Property valuemb() As String
         e.Graphics.FillEllipse(pthGb, 0I, 0I, ancho, ancho)
         pthGb.Dispose()
         pat.Dispose()
-        Dim pen As SolidBrush = New SolidBrush(Color.FromArgb(102, 0, 100, 100))
+        Dim ring_brush As SolidBrush = New SolidBrush(Color.FromArgb(102, 0, 100, 100))
         If Disc_Type = type_of_disc.DVD Then
             ' Percentage of capacity to one decimal, e.g. 2250 MB on a DVD gives 50.0.
             porc = Math.Round(100 * Val(value_mb) / 4500, 1)
@@ -108,15 +108,15 @@ Public Property valuemb() As String
             ' Width 200 at 50%: 0.5 * 150 + 50 = 125 px.
             Dim ancho_barra As Single = porc / 100 * ancho_apro + ancho2
             Dim centro As Single = ancho_barra / 2
-            e.Graphics.FillEllipse(pen, xc - centro, xc - centro, ancho_barra, ancho_barra)
+            e.Graphics.FillEllipse(ring_brush, xc - centro, xc - centro, ancho_barra, ancho_barra)
         ElseIf Disc_Type = type_of_disc.CD Then
             porc = Math.Round(100 * Val(value_mb) / 700, 1)
             Dim ancho_apro As Integer = Width - Width / 4
             Dim ancho_barra As Single = porc / 100 * ancho_apro + ancho2
             Dim centro As Single = ancho_barra / 2
-            e.Graphics.FillEllipse(pen, xc - centro, xc - centro, ancho_barra, ancho_barra)
+            e.Graphics.FillEllipse(ring_brush, xc - centro, xc - centro, ancho_barra, ancho_barra)
         End If
-        pen.Dispose()
+        ring_brush.Dispose()
 
         Dim ancho_ajuste As Single = ancho2 / 2
         Using hub_brush As New SolidBrush(Color.FromArgb(102, 240, 96, 38))
