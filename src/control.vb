@@ -91,12 +91,12 @@ Public Property valuemb() As String
         Dim ancho As Single = Width
         Dim ancho2 As Single = Width / 4
         Dim porc As Double
-        Dim pat As Drawing2D.GraphicsPath = New Drawing2D.GraphicsPath()
-        pat.AddEllipse(0I, 0I, ancho, ancho)
+        Dim pat As GraphicsPath = New GraphicsPath()
+        pat.AddEllipse(0, 0, ancho, ancho)
         Dim pthGb As PathGradientBrush = New PathGradientBrush(pat)
         pthGb.CenterColor = Color.Blue
         pthGb.SurroundColors = New Color() {Color.Black}
-        e.Graphics.FillEllipse(pthGb, 0I, 0I, ancho, ancho)
+        e.Graphics.FillEllipse(pthGb, 0, 0, ancho, ancho)
         pthGb.Dispose()
         pat.Dispose()
         Dim ring_brush As SolidBrush = New SolidBrush(Color.FromArgb(102, 0, 100, 100))
