@@ -44,8 +44,8 @@ Public Property Disc_Type() As type_of_disc
 
                     End If
                 Case type_of_disc.CD
-                    If valuemb > 700 Then
-                        valuemb = 700
+                    If valuemb < 0 Then
+                        valuemb = 0
                     ElseIf valuemb > 700 Then
                         valuemb = 700
                     End If
